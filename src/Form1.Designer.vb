@@ -110,7 +110,7 @@ Partial Class Form1
         '
         'Column2
         '
-        Me.Column2.HeaderText = "A (PUNTO DI INSERIMENTO)"
+        Me.Column2.HeaderText = "A"
         Me.Column2.Name = "Column2"
         '
         'Column3
