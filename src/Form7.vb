@@ -458,7 +458,7 @@ Partial Public Class Form7
     ''' (TextBox2 takes Form4.TextBox8, TextBox3 takes Form4.TextBox5), so keep both sides in view
     ''' when adding a field.
     ''' </summary>
-    Private Sub Form7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
 
         TextBox4.Text = Form4.TextBox2.Text
         TextBox5.Text = Form4.TextBox1.Text

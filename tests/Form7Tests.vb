@@ -52,4 +52,18 @@ Public Class Form7Tests
         Forms.Form7.Button8.PerformClick()
         Assert.False(f7.Visible)
     End Sub
+
+    <Fact>
+    Sub MouseMoveCopiesTheCustomerDataFromForm4()
+        Dim f7 = Modulo()
+        Dim f4 = Forms.Form4
+        f4.TextBox2.Text = "Rossi"
+        f4.TextBox8.Text = "Mario"
+        f4.TextBox13.Text = "Via Roma"
+        f4.TextBox12.Text = "12"
+        f4.RichTextBox1.Text = "Note"
+        Raise(f7, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
+
+        Assert.Equal({"Rossi", "Mario", "Via Roma 12", "Note"}, {f7.TextBox4.Text, f7.TextBox2.Text, f7.TextBox24.Text, f7.RichTextBox2.Text})
+    End Sub
 End Class
