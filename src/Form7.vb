@@ -35,8 +35,11 @@ Partial Public Class Form7
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents Label58 As System.Windows.Forms.Label
 
+    ''' <summary>
+    ''' Opens the save dialog; its FileOk handler writes the RTF file. Button7 does the same.
+    ''' </summary>
     Private Sub EsportaRTFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EsportaRTFToolStripMenuItem.Click
-
+        SaveFileDialog1.ShowDialog()
 
     End Sub
 
@@ -51,7 +54,20 @@ Partial Public Class Form7
 
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        SaveFileDialog1.ShowDialog()
+    End Sub
 
+    ''' <summary>
+    ''' Writes the chosen file as RTF: one paragraph for every box that holds text, TextBox1 to
+    ''' TextBox58 and then RichTextBox1 and RichTextBox2, as the box's name, ": " and its text.
+    ''' </summary>
+    Private Sub SaveFileDialog1_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
+        Dim righe As New List(Of String)
+        For Each nome As String In Enumerable.Range(1, 58).Select(Function(n) "TextBox" & n).Concat({"RichTextBox1", "RichTextBox2"})
+            If Controls(nome).Text <> "" Then righe.Add(nome & ": " & Controls(nome).Text)
+        Next
+        Dim documento As New RichTextBox With {.Text = String.Join(vbLf, righe)}
+        documento.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.RichText)
     End Sub
 
     ''' <summary>

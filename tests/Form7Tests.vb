@@ -66,4 +66,18 @@ Public Class Form7Tests
 
         Assert.Equal({"Rossi", "Mario", "Via Roma 12", "Note"}, {f7.TextBox4.Text, f7.TextBox2.Text, f7.TextBox24.Text, f7.RichTextBox2.Text})
     End Sub
+
+    <Fact>
+    Sub ExportWritesEveryFilledBoxAsAnRtfParagraph()
+        Dim f7 = Modulo()
+        Raise(f7.TextBox9, "OnMouseClick", Click)
+        f7.TextBox4.Text = "Rossi"
+        f7.RichTextBox1.Text = "Note"
+        f7.SaveFileDialog1.FileName = IO.Path.GetTempFileName()
+        Raise(f7.SaveFileDialog1, "OnFileOk", New ComponentModel.CancelEventArgs())
+
+        Dim document As New RichTextBox
+        document.LoadFile(f7.SaveFileDialog1.FileName, RichTextBoxStreamType.RichText)
+        Assert.Equal({"TextBox4: Rossi", "TextBox9: X", "RichTextBox1: Note"}, document.Lines.Where(Function(l) l <> ""))
+    End Sub
 End Class
