@@ -389,10 +389,19 @@ Public Class Form6
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-
+        SaveFileDialog1.Filter = "File CSV (*.csv)|*.csv"
+        SaveFileDialog1.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Writes the grid as it is shown, for Excel to open: the header row, then rows 0 to 26, each
+    ''' cell's formatted value, with ";" between the columns.
+    ''' </summary>
     Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
-
+        Dim righe As New List(Of String) From {String.Join(";", DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))}
+        For Each riga As DataGridViewRow In DataGridView1.Rows
+            righe.Add(String.Join(";", riga.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.FormattedValue)))
+        Next
+        IO.File.WriteAllLines(SaveFileDialog1.FileName, righe, System.Text.Encoding.UTF8)
     End Sub
 End Class
