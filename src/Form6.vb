@@ -296,7 +296,7 @@ Public Class Form6
         If Form1.RadioButton2.Checked And Val(DataGridView1.Item(5, 26).Value) > "1" And Form1.RadioButton4.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Red
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) >= "1" And Form1.RadioButton4.Checked Then
+        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= "1" And Form1.RadioButton4.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Green
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
         ElseIf Val(DataGridView1.Item(5, 26).Value) <= "0" Then
@@ -306,12 +306,12 @@ Public Class Form6
         End If
 
         ' The four blocks run one after another, not as one chain. Only the block matching the
-        ' checked pair can reach red or green, but the last branch of every block re-tests for a
-        ' zero total. Reordering the blocks can therefore change which colour ends up on the cell.
+        ' checked pair can reach red or green. The last branch of every block re-tests for a zero
+        ' total and colours it orange alike, so the order of the blocks does not change the colour.
         If Form1.RadioButton1.Checked And Val(DataGridView1.Item(5, 26).Value) > "2" And Form1.RadioButton4.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Red
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) >= "2" And Form1.RadioButton4.Checked Then
+        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= "2" And Form1.RadioButton4.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Green
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
         ElseIf Val(DataGridView1.Item(5, 26).Value) <= "0" Then
@@ -323,7 +323,7 @@ Public Class Form6
         If Form1.RadioButton2.Checked And Val(DataGridView1.Item(5, 26).Value) > "2" And Form1.RadioButton3.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Red
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) >= "2" And Form1.RadioButton3.Checked Then
+        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= "2" And Form1.RadioButton3.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Green
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
         ElseIf Val(DataGridView1.Item(5, 26).Value) <= "0" Then
@@ -335,7 +335,7 @@ Public Class Form6
         If Form1.RadioButton1.Checked And Val(DataGridView1.Item(5, 26).Value) > "4" And Form1.RadioButton3.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Red
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) >= "4" And Form1.RadioButton3.Checked Then
+        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= "4" And Form1.RadioButton3.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Green
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
         ElseIf Val(DataGridView1.Item(5, 26).Value) <= "0" Then
@@ -347,7 +347,7 @@ Public Class Form6
         If Form1.RadioButton2.Checked And Val(DataGridView1.Item(6, 26).Value) > "1" And Form1.RadioButton4.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Red
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) >= "1" And Form1.RadioButton4.Checked Then
+        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= "1" And Form1.RadioButton4.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Green
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
         ElseIf Val(DataGridView1.Item(6, 26).Value) <= "0" Then
@@ -358,7 +358,7 @@ Public Class Form6
         If Form1.RadioButton1.Checked And Val(DataGridView1.Item(6, 26).Value) > "2" And Form1.RadioButton4.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Red
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) >= "2" And Form1.RadioButton4.Checked Then
+        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= "2" And Form1.RadioButton4.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Green
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
         ElseIf Val(DataGridView1.Item(6, 26).Value) <= "0" Then
@@ -369,7 +369,7 @@ Public Class Form6
         If Form1.RadioButton2.Checked And Val(DataGridView1.Item(6, 26).Value) > "2" And Form1.RadioButton3.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Red
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) >= "2" And Form1.RadioButton3.Checked Then
+        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= "2" And Form1.RadioButton3.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Green
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
         ElseIf Val(DataGridView1.Item(6, 26).Value) <= "0" Then
@@ -380,7 +380,7 @@ Public Class Form6
         If Form1.RadioButton1.Checked And Val(DataGridView1.Item(6, 26).Value) > "4" And Form1.RadioButton3.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Red
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) >= "4" And Form1.RadioButton3.Checked Then
+        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= "4" And Form1.RadioButton3.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Green
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
         ElseIf Val(DataGridView1.Item(6, 26).Value) <= "0" Then

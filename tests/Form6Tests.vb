@@ -32,6 +32,24 @@ Public Class Form6Tests
         Assert.Equal(0.35, CDbl(f6.DataGridView1.Item(6, 26).Value), 6)
     End Sub
 
+    ''' <summary>
+    ''' Each pair of radio buttons on Form1 has its limit: a total of 0 is orange, a total up to the
+    ''' limit green and one over it red, for SOMMA F and SOMMA SF alike.
+    ''' </summary>
+    <Theory>
+    <InlineData(False, False, 1)>
+    <InlineData(True, False, 2)>
+    <InlineData(False, True, 2)>
+    <InlineData(True, True, 4)>
+    Sub TotalsAreColouredAgainstTheLimitOfTheChosenPair(metano As Boolean, radioButton3 As Boolean, limit As Double)
+        Dim colours = Function(f6 As WindowsApplication2.Form6) {f6.DataGridView1.Item(5, 26).Style.BackColor, f6.DataGridView1.Item(6, 26).Style.BackColor}
+
+        Assert.Equal({Color.Red, Color.Red}, colours(Risultati(metano, radioButton3, {CStr(limit + 0.5), True, True})))
+        Assert.Equal({Color.Orange, Color.Orange}, colours(Risultati(metano, radioButton3)))
+        Assert.Equal({Color.Green, Color.Green}, colours(Risultati(metano, radioButton3, {CStr(limit), True, True})))
+        Assert.Equal({Color.Orange, Color.Orange}, colours(Risultati(metano, radioButton3)))
+    End Sub
+
     <Fact>
     Sub ExportWritesTheGridAsShown()
         Dim f6 = Risultati(True, False, {"0.4", True, False}, {"0.35", False, False})
