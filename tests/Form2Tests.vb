@@ -50,13 +50,11 @@ Public Class Form2Tests
     Sub PictureBoxRestoresTheDefaultsOfTheGasOnForm1()
         Dim f2 = Utenze()
         f2.TextBox1.Text = "12345"
-        Forms.Form1.RadioButton2.Checked = True
-        Forms.Form1.RadioButton1.Checked = False
+        MainWindow(False, False)
         Raise(f2.PictureBox1, "OnClick", EventArgs.Empty)
         Assert.Equal({"91588", "101800"}, {f2.TextBox1.Text, f2.TextBox2.Text})
 
-        Forms.Form1.RadioButton1.Checked = True
-        Forms.Form1.RadioButton2.Checked = False
+        MainWindow(True, False)
         Raise(f2.PictureBox1, "OnClick", EventArgs.Empty)
         Assert.Equal({"34425", "38162"}, {f2.TextBox1.Text, f2.TextBox2.Text})
     End Sub
