@@ -33,17 +33,42 @@ Public Class Form2Tests
         Next
     End Sub
 
+    ''' <summary>A heating value that is not a number or is 0 is ignored; a power of only points counts as 0.</summary>
     <Fact>
-    Sub CucTickUsesPcsAndANonNumericPciIsIgnored()
+    Sub CucTickUsesPcsAndANonNumericOrZeroInputIsIgnored()
         Dim f2 = Utenze()
         f2.DataGridView1.Item(2, 0).Value = "10"
         f2.DataGridView1.Item(2, 1).Value = "10"
         f2.DataGridView1.Item(3, 1).Value = True
+        f2.DataGridView1.Item(2, 2).Value = ".."
         f2.TextBox1.Text = "."
+        f2.TextBox2.Text = "0"
         Paint(f2.DataGridView1)
 
         Assert.Equal(36000 / 34425, CDbl(f2.DataGridView1.Item(4, 0).Value), 6)
         Assert.Equal(36000 / 38162, CDbl(f2.DataGridView1.Item(4, 1).Value), 6)
+        Assert.Equal(0.0, CDbl(f2.DataGridView1.Item(4, 2).Value))
+    End Sub
+
+    ''' <summary>The point typed in heating values and powers stays the decimal point where the culture's is a comma.</summary>
+    <Fact>
+    Sub APointIsTheDecimalSeparatorUnderAnItalianCulture()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+        Try
+            Dim f2 = Utenze()
+            f2.TextBox2.Text = "38162.5"
+            f2.DataGridView1.Item(2, 0).Value = "1.5"
+            f2.DataGridView1.Item(2, 1).Value = "10"
+            f2.DataGridView1.Item(3, 1).Value = True
+            Paint(f2.DataGridView1)
+
+            Assert.Equal(5400 / 34425, CDbl(f2.DataGridView1.Item(4, 0).Value), 6)
+            Assert.Equal(36000 / 38162.5, CDbl(f2.DataGridView1.Item(4, 1).Value), 6)
+            Assert.Equal(5400 / 34425 + 36000 / 38162.5, CDbl(f2.DataGridView1.Item(5, 0).Value), 6)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
@@ -62,7 +87,10 @@ Public Class Form2Tests
     <Fact>
     Sub AnUntickedPointsRowIsLockedAndGrey()
         Dim f2 = Utenze()
+        f2.DataGridView1.Item(2, 2).Value = "10"
+        Paint(f2.DataGridView1)
         Forms.Form1.CheckBox3.Checked = False
+        Paint(f2.DataGridView1)
         Paint(f2.DataGridView1)
 
         Assert.Equal("", f2.DataGridView1.Item(0, 2).Value)
@@ -71,5 +99,7 @@ Public Class Form2Tests
         Assert.Equal("P3", f2.DataGridView1.Item(0, 3).Value)
         Assert.False(f2.DataGridView1.Item(2, 3).ReadOnly)
         Assert.Equal(Color.Khaki, f2.DataGridView1.Item(0, 3).Style.BackColor)
+        Assert.Equal(0.0, CDbl(f2.DataGridView1.Item(4, 2).Value))
+        Assert.Equal(0.0, CDbl(Forms.Form1.DataGridView1.Item(5, 0).Value))
     End Sub
 End Class
