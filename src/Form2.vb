@@ -1332,10 +1332,12 @@ Public Class Form2
     ''' <summary>
     ''' The grid reuses one editing TextBox for its text cells. So the key filter is attached only
     ''' while column 2 (power) is being edited and taken off for any other column. Left attached, it
-    ''' would stop letters in the description column too.
+    ''' would stop letters in the description column too. Taking it off before attaching it keeps
+    ''' a single copy on the box however many power cells are edited.
     ''' </summary>
     Private Sub DataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
         If DataGridView1.CurrentCellAddress.X = 2 Then
+            RemoveHandler e.Control.KeyPress, AddressOf cellTextBox_KeyPress
             AddHandler e.Control.KeyPress, AddressOf cellTextBox_KeyPress
         Else
             RemoveHandler e.Control.KeyPress, AddressOf cellTextBox_KeyPress

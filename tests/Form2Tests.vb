@@ -102,4 +102,23 @@ Public Class Form2Tests
         Assert.Equal(0.0, CDbl(f2.DataGridView1.Item(4, 2).Value))
         Assert.Equal(0.0, CDbl(Forms.Form1.DataGridView1.Item(5, 0).Value))
     End Sub
+
+    ''' <summary>
+    ''' The power cells' key filter leaves the editing box with them, even after two power edits:
+    ''' raised by hand, because .NET hands one editing box to every text cell where Mono makes new ones.
+    ''' </summary>
+    <Fact>
+    Sub LettersAreRefusedInPowerCellsOnly()
+        Dim f2 = Utenze()
+        Dim box = New DataGridViewTextBoxEditingControl()
+        Dim typeA = Function(column As Integer)
+                        f2.DataGridView1.CurrentCell = f2.DataGridView1.Item(column, 0)
+                        Raise(f2.DataGridView1, "OnEditingControlShowing", New DataGridViewEditingControlShowingEventArgs(box, New DataGridViewCellStyle()))
+                        Dim e = New KeyPressEventArgs("a"c)
+                        Raise(box, "OnKeyPress", e)
+                        Return e.Handled
+                    End Function
+
+        Assert.Equal({True, True, False}, {typeA(2), typeA(2), typeA(1)})
+    End Sub
 End Class
