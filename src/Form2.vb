@@ -441,62 +441,61 @@ Public Class Form2
             DataGridView1.Item(0, 24).Value = ""
         End If
 
-        ' One variable per row's Q, with names used as they stand. p01 is row 0 and the rest
-        ' follow row order as assigned below, ending with p1314 at row 24.
-        Dim p01 As Decimal
-        Dim p02 As Decimal
-        Dim p03 As Decimal
-        Dim p04 As Decimal
-        Dim p12 As Decimal
-        Dim p13 As Decimal
-        Dim p14 As Decimal
-        Dim p23 As Decimal
-        Dim p24 As Decimal
-        Dim p34 As Decimal
-        Dim p56 As Decimal
-        Dim p57 As Decimal
-        Dim p58 As Decimal
-        Dim p678 As Decimal
-        Dim p910 As Decimal
-        Dim p911 As Decimal
-        Dim p912 As Decimal
-        Dim p913 As Decimal
-        Dim p1011 As Decimal
-        Dim p1012 As Decimal
-        Dim p1013 As Decimal
-        Dim p1112 As Decimal
-        Dim p1113 As Decimal
-        Dim p1213 As Decimal
-        Dim p1314 As Decimal
+        ' One variable per row's Q: q0 holds row 0, and so on to q24 for row 24.
+        Dim q0 As Decimal
+        Dim q1 As Decimal
+        Dim q2 As Decimal
+        Dim q3 As Decimal
+        Dim q4 As Decimal
+        Dim q5 As Decimal
+        Dim q6 As Decimal
+        Dim q7 As Decimal
+        Dim q8 As Decimal
+        Dim q9 As Decimal
+        Dim q10 As Decimal
+        Dim q11 As Decimal
+        Dim q12 As Decimal
+        Dim q13 As Decimal
+        Dim q14 As Decimal
+        Dim q15 As Decimal
+        Dim q16 As Decimal
+        Dim q17 As Decimal
+        Dim q18 As Decimal
+        Dim q19 As Decimal
+        Dim q20 As Decimal
+        Dim q21 As Decimal
+        Dim q22 As Decimal
+        Dim q23 As Decimal
+        Dim q24 As Decimal
 
 
         ' These are the column 4 flows written earlier in this same pass, so the totals below
         ' always use the current divisors.
-        p01 = DataGridView1.Item(4, 0).Value
-        p02 = DataGridView1.Item(4, 1).Value
-        p03 = DataGridView1.Item(4, 2).Value
-        p04 = DataGridView1.Item(4, 3).Value
-        p12 = DataGridView1.Item(4, 4).Value
-        p13 = DataGridView1.Item(4, 5).Value
-        p14 = DataGridView1.Item(4, 6).Value
-        p23 = DataGridView1.Item(4, 7).Value
-        p24 = DataGridView1.Item(4, 8).Value
-        p34 = DataGridView1.Item(4, 9).Value
-        p56 = DataGridView1.Item(4, 10).Value
-        p57 = DataGridView1.Item(4, 11).Value
-        p58 = DataGridView1.Item(4, 12).Value
-        p678 = DataGridView1.Item(4, 13).Value
-        p910 = DataGridView1.Item(4, 14).Value
-        p911 = DataGridView1.Item(4, 15).Value
-        p912 = DataGridView1.Item(4, 16).Value
-        p913 = DataGridView1.Item(4, 17).Value
-        p1011 = DataGridView1.Item(4, 18).Value
-        p1012 = DataGridView1.Item(4, 19).Value
-        p1013 = DataGridView1.Item(4, 20).Value
-        p1112 = DataGridView1.Item(4, 21).Value
-        p1113 = DataGridView1.Item(4, 22).Value
-        p1213 = DataGridView1.Item(4, 23).Value
-        p1314 = DataGridView1.Item(4, 24).Value
+        q0 = DataGridView1.Item(4, 0).Value
+        q1 = DataGridView1.Item(4, 1).Value
+        q2 = DataGridView1.Item(4, 2).Value
+        q3 = DataGridView1.Item(4, 3).Value
+        q4 = DataGridView1.Item(4, 4).Value
+        q5 = DataGridView1.Item(4, 5).Value
+        q6 = DataGridView1.Item(4, 6).Value
+        q7 = DataGridView1.Item(4, 7).Value
+        q8 = DataGridView1.Item(4, 8).Value
+        q9 = DataGridView1.Item(4, 9).Value
+        q10 = DataGridView1.Item(4, 10).Value
+        q11 = DataGridView1.Item(4, 11).Value
+        q12 = DataGridView1.Item(4, 12).Value
+        q13 = DataGridView1.Item(4, 13).Value
+        q14 = DataGridView1.Item(4, 14).Value
+        q15 = DataGridView1.Item(4, 15).Value
+        q16 = DataGridView1.Item(4, 16).Value
+        q17 = DataGridView1.Item(4, 17).Value
+        q18 = DataGridView1.Item(4, 18).Value
+        q19 = DataGridView1.Item(4, 19).Value
+        q20 = DataGridView1.Item(4, 20).Value
+        q21 = DataGridView1.Item(4, 21).Value
+        q22 = DataGridView1.Item(4, 22).Value
+        q23 = DataGridView1.Item(4, 23).Value
+        q24 = DataGridView1.Item(4, 24).Value
 
 
         ' Each TOT Q is the row's own Q plus the TOT Q of the rows it feeds, so the rows form a
@@ -507,31 +506,31 @@ Public Class Form2
         ' changing its term in the sum of every row above it, not just its direct parent. Example:
         ' if only row 24 carries 1.0458, rows 24, 19, 14, 12, 9, 6, 3, 1 and 0 each show 1.0458
         ' and all the others show 0.
-        DataGridView1.Item(5, 0).Value = Val(p01) + Val(p02) + Val(p03) + Val(p04) + Val(p12) + Val(p13) + Val(p14) + Val(p23) + Val(p24) + Val(p34) + Val(p56) + Val(p57) + Val(p58) + Val(p678) + Val(p910) + Val(p911) + Val(p912) + Val(p913) + Val(p1011) + Val(p1012) + Val(p1013) + Val(p1112) + Val(p1113) + Val(p1213) + Val(p1314)
-        DataGridView1.Item(5, 1).Value = Val(p02) + Val(p04) + Val(p12) + Val(p14) + Val(p23) + Val(p24) + Val(p34) + Val(p56) + Val(p57) + Val(p58) + Val(p678) + Val(p910) + Val(p912) + Val(p913) + Val(p1011) + Val(p1012) + Val(p1112) + Val(p1113) + Val(p1213) + Val(p1314)
-        DataGridView1.Item(5, 2).Value = Val(p03) + Val(p13) + Val(p911) + Val(p1013)
-        DataGridView1.Item(5, 3).Value = Val(p04) + Val(p23) + Val(p57) + Val(p913) + Val(p1113) + Val(p14) + Val(p56) + Val(p678) + Val(p1011) + Val(p1213) + Val(p34) + Val(p58) + Val(p910) + Val(p1012) + Val(p1314)
-        DataGridView1.Item(5, 4).Value = Val(p12) + Val(p24) + Val(p912) + Val(p1112)
-        DataGridView1.Item(5, 5).Value = Val(p13) + Val(p911) + Val(p1013)
-        DataGridView1.Item(5, 6).Value = Val(p14) + Val(p56) + Val(p678) + Val(p1011) + Val(p1213) + Val(p34) + Val(p58) + Val(p910) + Val(p1012) + Val(p1314)
-        DataGridView1.Item(5, 7).Value = Val(p23) + Val(p57) + Val(p913) + Val(p1113)
-        DataGridView1.Item(5, 8).Value = Val(p24) + Val(p912) + Val(p1112)
-        DataGridView1.Item(5, 9).Value = Val(p34) + Val(p58) + Val(p910) + Val(p1012) + Val(p1314)
-        DataGridView1.Item(5, 10).Value = Val(p56) + Val(p678) + Val(p1011) + Val(p1213)
-        DataGridView1.Item(5, 11).Value = Val(p57) + Val(p913) + Val(p1113)
-        DataGridView1.Item(5, 12).Value = Val(p58) + Val(p910) + Val(p1012) + Val(p1314)
-        DataGridView1.Item(5, 13).Value = Val(p678) + Val(p1011) + Val(p1213)
-        DataGridView1.Item(5, 14).Value = Val(p910) + Val(p1012) + Val(p1314)
-        DataGridView1.Item(5, 15).Value = Val(p911) + Val(p1013)
-        DataGridView1.Item(5, 16).Value = Val(p912) + Val(p1112)
-        DataGridView1.Item(5, 17).Value = Val(p913) + Val(p1113)
-        DataGridView1.Item(5, 18).Value = Val(p1011) + Val(p1213)
-        DataGridView1.Item(5, 19).Value = Val(p1012) + Val(p1314)
-        DataGridView1.Item(5, 20).Value = Val(p1013)
-        DataGridView1.Item(5, 21).Value = Val(p1112)
-        DataGridView1.Item(5, 22).Value = Val(p1113)
-        DataGridView1.Item(5, 23).Value = Val(p1213)
-        DataGridView1.Item(5, 24).Value = Val(p1314)
+        DataGridView1.Item(5, 0).Value = Val(q0) + Val(q1) + Val(q2) + Val(q3) + Val(q4) + Val(q5) + Val(q6) + Val(q7) + Val(q8) + Val(q9) + Val(q10) + Val(q11) + Val(q12) + Val(q13) + Val(q14) + Val(q15) + Val(q16) + Val(q17) + Val(q18) + Val(q19) + Val(q20) + Val(q21) + Val(q22) + Val(q23) + Val(q24)
+        DataGridView1.Item(5, 1).Value = Val(q1) + Val(q3) + Val(q4) + Val(q6) + Val(q7) + Val(q8) + Val(q9) + Val(q10) + Val(q11) + Val(q12) + Val(q13) + Val(q14) + Val(q16) + Val(q17) + Val(q18) + Val(q19) + Val(q21) + Val(q22) + Val(q23) + Val(q24)
+        DataGridView1.Item(5, 2).Value = Val(q2) + Val(q5) + Val(q15) + Val(q20)
+        DataGridView1.Item(5, 3).Value = Val(q3) + Val(q7) + Val(q11) + Val(q17) + Val(q22) + Val(q6) + Val(q10) + Val(q13) + Val(q18) + Val(q23) + Val(q9) + Val(q12) + Val(q14) + Val(q19) + Val(q24)
+        DataGridView1.Item(5, 4).Value = Val(q4) + Val(q8) + Val(q16) + Val(q21)
+        DataGridView1.Item(5, 5).Value = Val(q5) + Val(q15) + Val(q20)
+        DataGridView1.Item(5, 6).Value = Val(q6) + Val(q10) + Val(q13) + Val(q18) + Val(q23) + Val(q9) + Val(q12) + Val(q14) + Val(q19) + Val(q24)
+        DataGridView1.Item(5, 7).Value = Val(q7) + Val(q11) + Val(q17) + Val(q22)
+        DataGridView1.Item(5, 8).Value = Val(q8) + Val(q16) + Val(q21)
+        DataGridView1.Item(5, 9).Value = Val(q9) + Val(q12) + Val(q14) + Val(q19) + Val(q24)
+        DataGridView1.Item(5, 10).Value = Val(q10) + Val(q13) + Val(q18) + Val(q23)
+        DataGridView1.Item(5, 11).Value = Val(q11) + Val(q17) + Val(q22)
+        DataGridView1.Item(5, 12).Value = Val(q12) + Val(q14) + Val(q19) + Val(q24)
+        DataGridView1.Item(5, 13).Value = Val(q13) + Val(q18) + Val(q23)
+        DataGridView1.Item(5, 14).Value = Val(q14) + Val(q19) + Val(q24)
+        DataGridView1.Item(5, 15).Value = Val(q15) + Val(q20)
+        DataGridView1.Item(5, 16).Value = Val(q16) + Val(q21)
+        DataGridView1.Item(5, 17).Value = Val(q17) + Val(q22)
+        DataGridView1.Item(5, 18).Value = Val(q18) + Val(q23)
+        DataGridView1.Item(5, 19).Value = Val(q19) + Val(q24)
+        DataGridView1.Item(5, 20).Value = Val(q20)
+        DataGridView1.Item(5, 21).Value = Val(q21)
+        DataGridView1.Item(5, 22).Value = Val(q22)
+        DataGridView1.Item(5, 23).Value = Val(q23)
+        DataGridView1.Item(5, 24).Value = Val(q24)
 
         ' A row whose name cell is empty is unused: its other cells become read-only, so no power
         ' can be typed into it. A name cell holding Nothing also counts as empty, since Nothing
