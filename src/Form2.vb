@@ -75,175 +75,175 @@ Public Class Form2
         ' is not a number, such as ".", and the row of a point not in use (empty name cell). Val
         ' reads "." as the decimal point whatever the system's culture.
         If DataGridView1.Item(3, 0).Value = True Then
-            DataGridView1.Item(4, 0).Value = (Val(If(DataGridView1.Item(0, 0).Value = "", 0, DataGridView1.Item(2, 0).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 0).Value = (Val(If(DataGridView1.Item(0, 0).Value = "", 0, DataGridView1.Item(2, 0).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 0).Value = False Then
-            DataGridView1.Item(4, 0).Value = (Val(If(DataGridView1.Item(0, 0).Value = "", 0, DataGridView1.Item(2, 0).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 0).Value = (Val(If(DataGridView1.Item(0, 0).Value = "", 0, DataGridView1.Item(2, 0).Value)) * 3600) / pci
         End If
 
         If DataGridView1.Item(3, 1).Value = True Then
-            DataGridView1.Item(4, 1).Value = (Val(If(DataGridView1.Item(0, 1).Value = "", 0, DataGridView1.Item(2, 1).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 1).Value = (Val(If(DataGridView1.Item(0, 1).Value = "", 0, DataGridView1.Item(2, 1).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 1).Value = False Then
-            DataGridView1.Item(4, 1).Value = (Val(If(DataGridView1.Item(0, 1).Value = "", 0, DataGridView1.Item(2, 1).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 1).Value = (Val(If(DataGridView1.Item(0, 1).Value = "", 0, DataGridView1.Item(2, 1).Value)) * 3600) / pci
         End If
 
         If DataGridView1.Item(3, 2).Value = True Then
-            DataGridView1.Item(4, 2).Value = (Val(If(DataGridView1.Item(0, 2).Value = "", 0, DataGridView1.Item(2, 2).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 2).Value = (Val(If(DataGridView1.Item(0, 2).Value = "", 0, DataGridView1.Item(2, 2).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 2).Value = False Then
-            DataGridView1.Item(4, 2).Value = (Val(If(DataGridView1.Item(0, 2).Value = "", 0, DataGridView1.Item(2, 2).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 2).Value = (Val(If(DataGridView1.Item(0, 2).Value = "", 0, DataGridView1.Item(2, 2).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 3).Value = True Then
-            DataGridView1.Item(4, 3).Value = (Val(If(DataGridView1.Item(0, 3).Value = "", 0, DataGridView1.Item(2, 3).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 3).Value = (Val(If(DataGridView1.Item(0, 3).Value = "", 0, DataGridView1.Item(2, 3).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 3).Value = False Then
-            DataGridView1.Item(4, 3).Value = (Val(If(DataGridView1.Item(0, 3).Value = "", 0, DataGridView1.Item(2, 3).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 3).Value = (Val(If(DataGridView1.Item(0, 3).Value = "", 0, DataGridView1.Item(2, 3).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 4).Value = True Then
-            DataGridView1.Item(4, 4).Value = (Val(If(DataGridView1.Item(0, 4).Value = "", 0, DataGridView1.Item(2, 4).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 4).Value = (Val(If(DataGridView1.Item(0, 4).Value = "", 0, DataGridView1.Item(2, 4).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 4).Value = False Then
-            DataGridView1.Item(4, 4).Value = (Val(If(DataGridView1.Item(0, 4).Value = "", 0, DataGridView1.Item(2, 4).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 4).Value = (Val(If(DataGridView1.Item(0, 4).Value = "", 0, DataGridView1.Item(2, 4).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 5).Value = True Then
-            DataGridView1.Item(4, 5).Value = (Val(If(DataGridView1.Item(0, 5).Value = "", 0, DataGridView1.Item(2, 5).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 5).Value = (Val(If(DataGridView1.Item(0, 5).Value = "", 0, DataGridView1.Item(2, 5).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 5).Value = False Then
-            DataGridView1.Item(4, 5).Value = (Val(If(DataGridView1.Item(0, 5).Value = "", 0, DataGridView1.Item(2, 5).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 5).Value = (Val(If(DataGridView1.Item(0, 5).Value = "", 0, DataGridView1.Item(2, 5).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 6).Value = True Then
-            DataGridView1.Item(4, 6).Value = (Val(If(DataGridView1.Item(0, 6).Value = "", 0, DataGridView1.Item(2, 6).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 6).Value = (Val(If(DataGridView1.Item(0, 6).Value = "", 0, DataGridView1.Item(2, 6).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 6).Value = False Then
-            DataGridView1.Item(4, 6).Value = (Val(If(DataGridView1.Item(0, 6).Value = "", 0, DataGridView1.Item(2, 6).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 6).Value = (Val(If(DataGridView1.Item(0, 6).Value = "", 0, DataGridView1.Item(2, 6).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 7).Value = True Then
-            DataGridView1.Item(4, 7).Value = (Val(If(DataGridView1.Item(0, 7).Value = "", 0, DataGridView1.Item(2, 7).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 7).Value = (Val(If(DataGridView1.Item(0, 7).Value = "", 0, DataGridView1.Item(2, 7).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 7).Value = False Then
-            DataGridView1.Item(4, 7).Value = (Val(If(DataGridView1.Item(0, 7).Value = "", 0, DataGridView1.Item(2, 7).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 7).Value = (Val(If(DataGridView1.Item(0, 7).Value = "", 0, DataGridView1.Item(2, 7).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 8).Value = True Then
-            DataGridView1.Item(4, 8).Value = (Val(If(DataGridView1.Item(0, 8).Value = "", 0, DataGridView1.Item(2, 8).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 8).Value = (Val(If(DataGridView1.Item(0, 8).Value = "", 0, DataGridView1.Item(2, 8).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 8).Value = False Then
-            DataGridView1.Item(4, 8).Value = (Val(If(DataGridView1.Item(0, 8).Value = "", 0, DataGridView1.Item(2, 8).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 8).Value = (Val(If(DataGridView1.Item(0, 8).Value = "", 0, DataGridView1.Item(2, 8).Value)) * 3600) / pci
         End If
 
         If DataGridView1.Item(3, 9).Value = True Then
-            DataGridView1.Item(4, 9).Value = (Val(If(DataGridView1.Item(0, 9).Value = "", 0, DataGridView1.Item(2, 9).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 9).Value = (Val(If(DataGridView1.Item(0, 9).Value = "", 0, DataGridView1.Item(2, 9).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 9).Value = False Then
-            DataGridView1.Item(4, 9).Value = (Val(If(DataGridView1.Item(0, 9).Value = "", 0, DataGridView1.Item(2, 9).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 9).Value = (Val(If(DataGridView1.Item(0, 9).Value = "", 0, DataGridView1.Item(2, 9).Value)) * 3600) / pci
         End If
 
         If DataGridView1.Item(3, 10).Value = True Then
-            DataGridView1.Item(4, 10).Value = (Val(If(DataGridView1.Item(0, 10).Value = "", 0, DataGridView1.Item(2, 10).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 10).Value = (Val(If(DataGridView1.Item(0, 10).Value = "", 0, DataGridView1.Item(2, 10).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 10).Value = False Then
-            DataGridView1.Item(4, 10).Value = (Val(If(DataGridView1.Item(0, 10).Value = "", 0, DataGridView1.Item(2, 10).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 10).Value = (Val(If(DataGridView1.Item(0, 10).Value = "", 0, DataGridView1.Item(2, 10).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 11).Value = True Then
-            DataGridView1.Item(4, 11).Value = (Val(If(DataGridView1.Item(0, 11).Value = "", 0, DataGridView1.Item(2, 11).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 11).Value = (Val(If(DataGridView1.Item(0, 11).Value = "", 0, DataGridView1.Item(2, 11).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 11).Value = False Then
-            DataGridView1.Item(4, 11).Value = (Val(If(DataGridView1.Item(0, 11).Value = "", 0, DataGridView1.Item(2, 11).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 11).Value = (Val(If(DataGridView1.Item(0, 11).Value = "", 0, DataGridView1.Item(2, 11).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 12).Value = True Then
-            DataGridView1.Item(4, 12).Value = (Val(If(DataGridView1.Item(0, 12).Value = "", 0, DataGridView1.Item(2, 12).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 12).Value = (Val(If(DataGridView1.Item(0, 12).Value = "", 0, DataGridView1.Item(2, 12).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 12).Value = False Then
-            DataGridView1.Item(4, 12).Value = (Val(If(DataGridView1.Item(0, 12).Value = "", 0, DataGridView1.Item(2, 12).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 12).Value = (Val(If(DataGridView1.Item(0, 12).Value = "", 0, DataGridView1.Item(2, 12).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 13).Value = True Then
-            DataGridView1.Item(4, 13).Value = (Val(If(DataGridView1.Item(0, 13).Value = "", 0, DataGridView1.Item(2, 13).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 13).Value = (Val(If(DataGridView1.Item(0, 13).Value = "", 0, DataGridView1.Item(2, 13).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 13).Value = False Then
-            DataGridView1.Item(4, 13).Value = (Val(If(DataGridView1.Item(0, 13).Value = "", 0, DataGridView1.Item(2, 13).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 13).Value = (Val(If(DataGridView1.Item(0, 13).Value = "", 0, DataGridView1.Item(2, 13).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 14).Value = True Then
-            DataGridView1.Item(4, 14).Value = (Val(If(DataGridView1.Item(0, 14).Value = "", 0, DataGridView1.Item(2, 14).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 14).Value = (Val(If(DataGridView1.Item(0, 14).Value = "", 0, DataGridView1.Item(2, 14).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 14).Value = False Then
-            DataGridView1.Item(4, 14).Value = (Val(If(DataGridView1.Item(0, 14).Value = "", 0, DataGridView1.Item(2, 14).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 14).Value = (Val(If(DataGridView1.Item(0, 14).Value = "", 0, DataGridView1.Item(2, 14).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 15).Value = True Then
-            DataGridView1.Item(4, 15).Value = (Val(If(DataGridView1.Item(0, 15).Value = "", 0, DataGridView1.Item(2, 15).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 15).Value = (Val(If(DataGridView1.Item(0, 15).Value = "", 0, DataGridView1.Item(2, 15).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 15).Value = False Then
-            DataGridView1.Item(4, 15).Value = (Val(If(DataGridView1.Item(0, 15).Value = "", 0, DataGridView1.Item(2, 15).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 15).Value = (Val(If(DataGridView1.Item(0, 15).Value = "", 0, DataGridView1.Item(2, 15).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 16).Value = True Then
-            DataGridView1.Item(4, 16).Value = (Val(If(DataGridView1.Item(0, 16).Value = "", 0, DataGridView1.Item(2, 16).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 16).Value = (Val(If(DataGridView1.Item(0, 16).Value = "", 0, DataGridView1.Item(2, 16).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 16).Value = False Then
-            DataGridView1.Item(4, 16).Value = (Val(If(DataGridView1.Item(0, 16).Value = "", 0, DataGridView1.Item(2, 16).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 16).Value = (Val(If(DataGridView1.Item(0, 16).Value = "", 0, DataGridView1.Item(2, 16).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 17).Value = True Then
-            DataGridView1.Item(4, 17).Value = (Val(If(DataGridView1.Item(0, 17).Value = "", 0, DataGridView1.Item(2, 17).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 17).Value = (Val(If(DataGridView1.Item(0, 17).Value = "", 0, DataGridView1.Item(2, 17).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 17).Value = False Then
-            DataGridView1.Item(4, 17).Value = (Val(If(DataGridView1.Item(0, 17).Value = "", 0, DataGridView1.Item(2, 17).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 17).Value = (Val(If(DataGridView1.Item(0, 17).Value = "", 0, DataGridView1.Item(2, 17).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 18).Value = True Then
-            DataGridView1.Item(4, 18).Value = (Val(If(DataGridView1.Item(0, 18).Value = "", 0, DataGridView1.Item(2, 18).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 18).Value = (Val(If(DataGridView1.Item(0, 18).Value = "", 0, DataGridView1.Item(2, 18).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 18).Value = False Then
-            DataGridView1.Item(4, 18).Value = (Val(If(DataGridView1.Item(0, 18).Value = "", 0, DataGridView1.Item(2, 18).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 18).Value = (Val(If(DataGridView1.Item(0, 18).Value = "", 0, DataGridView1.Item(2, 18).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 19).Value = True Then
-            DataGridView1.Item(4, 19).Value = (Val(If(DataGridView1.Item(0, 19).Value = "", 0, DataGridView1.Item(2, 19).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 19).Value = (Val(If(DataGridView1.Item(0, 19).Value = "", 0, DataGridView1.Item(2, 19).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 19).Value = False Then
-            DataGridView1.Item(4, 19).Value = (Val(If(DataGridView1.Item(0, 19).Value = "", 0, DataGridView1.Item(2, 19).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 19).Value = (Val(If(DataGridView1.Item(0, 19).Value = "", 0, DataGridView1.Item(2, 19).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 20).Value = True Then
-            DataGridView1.Item(4, 20).Value = (Val(If(DataGridView1.Item(0, 20).Value = "", 0, DataGridView1.Item(2, 20).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 20).Value = (Val(If(DataGridView1.Item(0, 20).Value = "", 0, DataGridView1.Item(2, 20).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 20).Value = False Then
-            DataGridView1.Item(4, 20).Value = (Val(If(DataGridView1.Item(0, 20).Value = "", 0, DataGridView1.Item(2, 20).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 20).Value = (Val(If(DataGridView1.Item(0, 20).Value = "", 0, DataGridView1.Item(2, 20).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 21).Value = True Then
-            DataGridView1.Item(4, 21).Value = (Val(If(DataGridView1.Item(0, 21).Value = "", 0, DataGridView1.Item(2, 21).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 21).Value = (Val(If(DataGridView1.Item(0, 21).Value = "", 0, DataGridView1.Item(2, 21).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 21).Value = False Then
-            DataGridView1.Item(4, 21).Value = (Val(If(DataGridView1.Item(0, 21).Value = "", 0, DataGridView1.Item(2, 21).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 21).Value = (Val(If(DataGridView1.Item(0, 21).Value = "", 0, DataGridView1.Item(2, 21).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 22).Value = True Then
-            DataGridView1.Item(4, 22).Value = (Val(If(DataGridView1.Item(0, 22).Value = "", 0, DataGridView1.Item(2, 22).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 22).Value = (Val(If(DataGridView1.Item(0, 22).Value = "", 0, DataGridView1.Item(2, 22).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 22).Value = False Then
-            DataGridView1.Item(4, 22).Value = (Val(If(DataGridView1.Item(0, 22).Value = "", 0, DataGridView1.Item(2, 22).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 22).Value = (Val(If(DataGridView1.Item(0, 22).Value = "", 0, DataGridView1.Item(2, 22).Value)) * 3600) / pci
         End If
 
 
         If DataGridView1.Item(3, 23).Value = True Then
-            DataGridView1.Item(4, 23).Value = (Val(If(DataGridView1.Item(0, 23).Value = "", 0, DataGridView1.Item(2, 23).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 23).Value = (Val(If(DataGridView1.Item(0, 23).Value = "", 0, DataGridView1.Item(2, 23).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 23).Value = False Then
-            DataGridView1.Item(4, 23).Value = (Val(If(DataGridView1.Item(0, 23).Value = "", 0, DataGridView1.Item(2, 23).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 23).Value = (Val(If(DataGridView1.Item(0, 23).Value = "", 0, DataGridView1.Item(2, 23).Value)) * 3600) / pci
         End If
 
 
         ' Last row, 24. Any extra row would need its own block here, a term in the totals below, a
         ' copy to Form1 and its own locking and colouring.
         If DataGridView1.Item(3, 24).Value = True Then
-            DataGridView1.Item(4, 24).Value = (Val(If(DataGridView1.Item(0, 24).Value = "", 0, DataGridView1.Item(2, 24).Value)) * 3600) / Val(pcs)
+            DataGridView1.Item(4, 24).Value = (Val(If(DataGridView1.Item(0, 24).Value = "", 0, DataGridView1.Item(2, 24).Value)) * 3600) / pcs
         ElseIf DataGridView1.Item(3, 24).Value = False Then
-            DataGridView1.Item(4, 24).Value = (Val(If(DataGridView1.Item(0, 24).Value = "", 0, DataGridView1.Item(2, 24).Value)) * 3600) / Val(pci)
+            DataGridView1.Item(4, 24).Value = (Val(If(DataGridView1.Item(0, 24).Value = "", 0, DataGridView1.Item(2, 24).Value)) * 3600) / pci
         End If
 
 
