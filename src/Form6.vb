@@ -290,16 +290,15 @@ Public Class Form6
 
         ' The limit for the F total depends on the pair of radio buttons checked on Form1.
         ' RadioButton2 with RadioButton4 gives 1, RadioButton1 with RadioButton4 gives 2,
-        ' RadioButton2 with RadioButton3 gives 2, and RadioButton1 with RadioButton3 gives 4. The
-        ' string on the right is converted to a number, so the comparison is numeric. For example,
-        ' a total of 1.2 with RadioButton2 and RadioButton4 checked turns red.
-        If Form1.RadioButton2.Checked And Val(DataGridView1.Item(5, 26).Value) > "1" And Form1.RadioButton4.Checked Then
+        ' RadioButton2 with RadioButton3 gives 2, and RadioButton1 with RadioButton3 gives 4. For
+        ' example, a total of 1.2 with RadioButton2 and RadioButton4 checked turns red.
+        If Form1.RadioButton2.Checked And Val(DataGridView1.Item(5, 26).Value) > 1 And Form1.RadioButton4.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Red
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= "1" And Form1.RadioButton4.Checked Then
+        ElseIf Form1.RadioButton2.Checked And 0 < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= 1 And Form1.RadioButton4.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Green
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Val(DataGridView1.Item(5, 26).Value) <= "0" Then
+        ElseIf Val(DataGridView1.Item(5, 26).Value) <= 0 Then
             ' A total of 0 or less means no row was flagged, or every flagged drop was 0. Only the
             ' back colour changes here; the fore colour keeps whatever an earlier paint set.
             DataGridView1.Item(5, 26).Style.BackColor = Color.Orange
@@ -308,82 +307,82 @@ Public Class Form6
         ' The four blocks run one after another, not as one chain. Only the block matching the
         ' checked pair can reach red or green. The last branch of every block re-tests for a zero
         ' total and colours it orange alike, so the order of the blocks does not change the colour.
-        If Form1.RadioButton1.Checked And Val(DataGridView1.Item(5, 26).Value) > "2" And Form1.RadioButton4.Checked Then
+        If Form1.RadioButton1.Checked And Val(DataGridView1.Item(5, 26).Value) > 2 And Form1.RadioButton4.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Red
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= "2" And Form1.RadioButton4.Checked Then
+        ElseIf Form1.RadioButton1.Checked And 0 < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= 2 And Form1.RadioButton4.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Green
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Val(DataGridView1.Item(5, 26).Value) <= "0" Then
+        ElseIf Val(DataGridView1.Item(5, 26).Value) <= 0 Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Orange
         End If
 
         ' Here RadioButton3 replaces RadioButton4 and the limits double. The limit is 2 with
         ' RadioButton2 and 4 with RadioButton1.
-        If Form1.RadioButton2.Checked And Val(DataGridView1.Item(5, 26).Value) > "2" And Form1.RadioButton3.Checked Then
+        If Form1.RadioButton2.Checked And Val(DataGridView1.Item(5, 26).Value) > 2 And Form1.RadioButton3.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Red
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= "2" And Form1.RadioButton3.Checked Then
+        ElseIf Form1.RadioButton2.Checked And 0 < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= 2 And Form1.RadioButton3.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Green
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Val(DataGridView1.Item(5, 26).Value) <= "0" Then
+        ElseIf Val(DataGridView1.Item(5, 26).Value) <= 0 Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Orange
         End If
 
         ' This is the highest limit, 4 mbar, for RadioButton1 with RadioButton3. A total of 3.5
         ' stays below it and does not turn red.
-        If Form1.RadioButton1.Checked And Val(DataGridView1.Item(5, 26).Value) > "4" And Form1.RadioButton3.Checked Then
+        If Form1.RadioButton1.Checked And Val(DataGridView1.Item(5, 26).Value) > 4 And Form1.RadioButton3.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Red
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= "4" And Form1.RadioButton3.Checked Then
+        ElseIf Form1.RadioButton1.Checked And 0 < Val(DataGridView1.Item(5, 26).Value) And Val(DataGridView1.Item(5, 26).Value) <= 4 And Form1.RadioButton3.Checked Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Green
             DataGridView1.Item(5, 26).Style.ForeColor = Color.White
-        ElseIf Val(DataGridView1.Item(5, 26).Value) <= "0" Then
+        ElseIf Val(DataGridView1.Item(5, 26).Value) <= 0 Then
             DataGridView1.Item(5, 26).Style.BackColor = Color.Orange
         End If
         ' The SF total uses the same four limits and the same block order as the F total above.
         ' Keep the two sets in step when a limit changes, because each total is coloured only by
         ' its own blocks.
-        If Form1.RadioButton2.Checked And Val(DataGridView1.Item(6, 26).Value) > "1" And Form1.RadioButton4.Checked Then
+        If Form1.RadioButton2.Checked And Val(DataGridView1.Item(6, 26).Value) > 1 And Form1.RadioButton4.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Red
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= "1" And Form1.RadioButton4.Checked Then
+        ElseIf Form1.RadioButton2.Checked And 0 < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= 1 And Form1.RadioButton4.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Green
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Val(DataGridView1.Item(6, 26).Value) <= "0" Then
+        ElseIf Val(DataGridView1.Item(6, 26).Value) <= 0 Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Orange
         End If
 
         ' The SF limit is 2 for RadioButton1 with RadioButton4.
-        If Form1.RadioButton1.Checked And Val(DataGridView1.Item(6, 26).Value) > "2" And Form1.RadioButton4.Checked Then
+        If Form1.RadioButton1.Checked And Val(DataGridView1.Item(6, 26).Value) > 2 And Form1.RadioButton4.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Red
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= "2" And Form1.RadioButton4.Checked Then
+        ElseIf Form1.RadioButton1.Checked And 0 < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= 2 And Form1.RadioButton4.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Green
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Val(DataGridView1.Item(6, 26).Value) <= "0" Then
+        ElseIf Val(DataGridView1.Item(6, 26).Value) <= 0 Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Orange
         End If
 
         ' The SF limit is 2 for RadioButton2 with RadioButton3.
-        If Form1.RadioButton2.Checked And Val(DataGridView1.Item(6, 26).Value) > "2" And Form1.RadioButton3.Checked Then
+        If Form1.RadioButton2.Checked And Val(DataGridView1.Item(6, 26).Value) > 2 And Form1.RadioButton3.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Red
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton2.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= "2" And Form1.RadioButton3.Checked Then
+        ElseIf Form1.RadioButton2.Checked And 0 < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= 2 And Form1.RadioButton3.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Green
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Val(DataGridView1.Item(6, 26).Value) <= "0" Then
+        ElseIf Val(DataGridView1.Item(6, 26).Value) <= 0 Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Orange
         End If
 
         ' The SF limit is 4 for RadioButton1 with RadioButton3.
-        If Form1.RadioButton1.Checked And Val(DataGridView1.Item(6, 26).Value) > "4" And Form1.RadioButton3.Checked Then
+        If Form1.RadioButton1.Checked And Val(DataGridView1.Item(6, 26).Value) > 4 And Form1.RadioButton3.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Red
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Form1.RadioButton1.Checked And "0" < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= "4" And Form1.RadioButton3.Checked Then
+        ElseIf Form1.RadioButton1.Checked And 0 < Val(DataGridView1.Item(6, 26).Value) And Val(DataGridView1.Item(6, 26).Value) <= 4 And Form1.RadioButton3.Checked Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Green
             DataGridView1.Item(6, 26).Style.ForeColor = Color.White
-        ElseIf Val(DataGridView1.Item(6, 26).Value) <= "0" Then
+        ElseIf Val(DataGridView1.Item(6, 26).Value) <= 0 Then
             DataGridView1.Item(6, 26).Style.BackColor = Color.Orange
         End If
     End Sub
